@@ -62,6 +62,7 @@ Public Class FormStandard
         If MsgBox("画面を終了します。", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question) = MsgBoxResult.Cancel Then
             e.Cancel = True
         End If
+        MyBase.OnClosing(e)
     End Sub
 #End Region
 
