@@ -27,6 +27,9 @@ namespace FormStandardTest
 
 		}
 
+		//Required by the Windows Form Designer
+		private System.ComponentModel.IContainer components = null;
+
 		//Form overrides dispose to clean up the component list.
 		protected override void Dispose(bool disposing)
 		{
@@ -60,7 +63,7 @@ namespace FormStandardTest
 		private void frmTest01_Closing(System.Object sender, System.ComponentModel.CancelEventArgs e)
 		{
 			// Runs on every close attempt; the message box blocks until dismissed, and e.Cancel is
-			// left unchanged, so closing always proceeds.
+			// left unchanged, so the close goes on unless FormStandard's question was cancelled.
 			Interaction.MsgBox("frmTest01側でのClosingイベント", MsgBoxStyle.Information, null);
 		}
 
