@@ -38,9 +38,9 @@ Public Class FormTests
     Public Sub CommitAndCancelButtonsAskFirst()
         Dim form = ShowTest01()
         Dim commit = CType(form.Controls("cmdCommit"), Button)
-        Dim cancel As Control = form.Controls("cmdCancel")
+        Dim cancel = CType(form.Controls("cmdCancel"), Button)
 
-        Assert.Equal({"編集内容を取り消します。"}, Answering(Sub() CType(cancel, Button).PerformClick(), DialogResult.OK))
+        Assert.Equal({"編集内容を取り消します。"}, Answering(Sub() cancel.PerformClick(), DialogResult.OK))
         Assert.True(cancel.Enabled)
 
         Assert.Equal({"表示内容で決定します。"}, Answering(Sub() commit.PerformClick(), DialogResult.Cancel))
