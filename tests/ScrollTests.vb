@@ -1,6 +1,6 @@
 Public Class ScrollTests
 
-    ' Job 1: frmWinHscrTest as the program starts it; Start, a finished pass, Stop.
+    ' Job 1: frmWinHscrTest as the program starts it; Start, a finished pass, Stop, and a handler's stop.
     <Fact>
     Public Sub WinHscrTestStartScrollsAndStopHolds()
         Using form As New WinHscrTest.frmWinHscrTest()
@@ -8,7 +8,12 @@ Public Class ScrollTests
             Dim scroller = CType(form.Controls("WinHscrLabel1"), WinHscrLabel.WinHscrLabel)
             Dim label As Control = scroller.Controls("lblDisplay")
             Dim passes As Integer
-            AddHandler scroller.ScrollFinished, Sub(sender As Object, cnt As Boolean) passes += 1
+            Dim stopRequested As Boolean
+            AddHandler scroller.ScrollFinished,
+                Sub(sender As Object, ByRef cnt As Boolean)
+                    passes += 1
+                    cnt = stopRequested
+                End Sub
 
             CType(form.Controls("cmdStart"), Button).PerformClick()
             Assert.Equal(0, label.Left)
@@ -22,10 +27,20 @@ Public Class ScrollTests
             Pump(3 * scroller.Interval)
             Assert.Equal(stoppedAt, label.Left)
             Assert.Equal(1, passes)
+
+            stopRequested = True
+            CType(form.Controls("cmdStart"), Button).PerformClick()
+            Assert.True(PumpUntil(Function() passes = 2))
+            stoppedAt = label.Left
+            Assert.True(stoppedAt + label.Width < 0)
+            Pump(3 * scroller.Interval)
+            Assert.Equal(stoppedAt, label.Left)
+            Assert.Equal(2, passes)
         End Using
     End Sub
 
-    ' Job 2: HscrLabel on a form scrolls, re-enters one label width from the left, stops, restarts.
+    ' Job 2: HscrLabel on a form scrolls, re-enters at the form's right edge, stops, restarts,
+    ' and stops when a handler asks.
     <Fact>
     Public Sub HscrLabelScrollsReentersStopsAndRestarts()
         Using form As New Form(), label As New HscrLabel.HscrLabel()
@@ -34,22 +49,35 @@ Public Class ScrollTests
             form.Controls.Add(label)
             form.Show()
             Dim passes As Integer
-            AddHandler label.ScrollFinished, Sub(sender As Object, cnt As Boolean) passes += 1
+            Dim stopRequested As Boolean
+            AddHandler label.ScrollFinished,
+                Sub(sender As Object, ByRef cnt As Boolean)
+                    passes += 1
+                    cnt = stopRequested
+                End Sub
 
             label.StartScroll(60)
             Assert.Equal(60, label.Left)
             Assert.True(PumpUntil(Function() label.Left <> 60))
             Assert.Equal(10, label.Left)
             Assert.True(PumpUntil(Function() passes = 1))
-            Assert.Equal(100, label.Left)
+            Assert.Equal(form.ClientSize.Width, label.Left)
 
             label.StopScroll()
             Pump(3 * label.interval)
-            Assert.Equal(100, label.Left)
+            Assert.Equal(form.ClientSize.Width, label.Left)
             Assert.Equal(1, passes)
 
             label.Restart(30)
             Assert.Equal(30, label.Left)
+
+            stopRequested = True
+            label.StartScroll(0)
+            Assert.True(PumpUntil(Function() passes = 2))
+            Assert.Equal(-150, label.Left)
+            Pump(3 * label.interval)
+            Assert.Equal(-150, label.Left)
+            Assert.Equal(2, passes)
         End Using
     End Sub
 

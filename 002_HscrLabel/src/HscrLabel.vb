@@ -9,7 +9,7 @@ Public Class HscrLabel
     Private mstrLinkURL As String           'リンクするURL
     Private mblnEnableLink As Boolean       'リンク有効/無効
 
-    Public Event ScrollFinished(ByVal sender As Object, ByVal cnt As Boolean)
+    Public Event ScrollFinished(ByVal sender As Object, ByRef cnt As Boolean)
 
     Public Property LinkURL() As String
         Get
@@ -68,9 +68,8 @@ Public Class HscrLabel
                 StopScroll()
 
             Else
-                ' Restarts one label width from the parent's left edge, e.g. width 200 gives Left
-                ' 200.
-                MyBase.Left = MyBase.Width
+                ' Restarts at the parent's right edge, so the label enters again from the right.
+                MyBase.Left = MyBase.Parent.ClientSize.Width
             End If
         Else
             ' Moves 50 pixels per tick, so a 100 ms interval gives 500 pixels a second.
