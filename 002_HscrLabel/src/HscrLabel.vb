@@ -31,13 +31,7 @@ Public Class HscrLabel
     End Property
 
     Public Sub Restart(ByVal StartPos As Integer)
-
-        Try
-
-        Finally
-            MyBase.Left = StartPos
-        End Try
-
+        MyBase.Left = StartPos
     End Sub
 
     Public Sub StartScroll(ByVal pos As Integer)
