@@ -10,9 +10,9 @@ Public Class ScrollTests
             Dim passes As Integer
             Dim stopRequested As Boolean
             AddHandler scroller.ScrollFinished,
-                Sub(sender As Object, ByRef cnt As Boolean)
+                Sub(sender As Object, ByRef bolHide As Boolean)
                     passes += 1
-                    cnt = stopRequested
+                    bolHide = stopRequested
                 End Sub
 
             CType(form.Controls("cmdStart"), Button).PerformClick()
@@ -51,9 +51,9 @@ Public Class ScrollTests
             Dim passes As Integer
             Dim stopRequested As Boolean
             AddHandler label.ScrollFinished,
-                Sub(sender As Object, ByRef cnt As Boolean)
+                Sub(sender As Object, ByRef bolHide As Boolean)
                     passes += 1
-                    cnt = stopRequested
+                    bolHide = stopRequested
                 End Sub
 
             label.StartScroll(60)

@@ -16,7 +16,7 @@ Public Class WinHscrLabel
     End Sub
 
     <System.ComponentModel.Description("スクロール完了通知についての説明です。")> _
-    Public Event ScrollFinished(ByVal sender As Object, ByRef cnt As Boolean)
+    Public Event ScrollFinished(ByVal sender As Object, ByRef bolHide As Boolean)
     Private mintCount As Integer
 
     '------------------------------------------------------------

@@ -21,7 +21,7 @@ Public Class frmHscrLabelExample
         Me.HscrLabel1.StartScroll(0)
     End Sub
 
-    Private Sub HscrLabel1_ScrollFinished(ByVal sender As Object, ByRef cnt As Boolean) Handles HscrLabel1.ScrollFinished
+    Private Sub HscrLabel1_ScrollFinished(ByVal sender As Object, ByRef bolHide As Boolean) Handles HscrLabel1.ScrollFinished
         mintCount += 1
         Me.Text = "HscrLabel Example: " & mintCount & " passes"
     End Sub

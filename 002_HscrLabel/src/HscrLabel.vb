@@ -9,7 +9,7 @@ Public Class HscrLabel
     Private mstrLinkURL As String           'リンクするURL
     Private mblnEnableLink As Boolean       'リンク有効/無効
 
-    Public Event ScrollFinished(ByVal sender As Object, ByRef cnt As Boolean)
+    Public Event ScrollFinished(ByVal sender As Object, ByRef bolHide As Boolean)
 
     Public Property LinkURL() As String
         Get
@@ -54,10 +54,10 @@ Public Class HscrLabel
 
             i = i + 1
 
-            Dim cnt As Boolean
-            RaiseEvent ScrollFinished(sender, cnt)
+            Dim bolHide As Boolean
+            RaiseEvent ScrollFinished(sender, bolHide)
 
-            If cnt = True Then
+            If bolHide = True Then
 
                 StopScroll()
 
