@@ -1,6 +1,6 @@
 Public Class FormTests
 
-    ' Job 3: only the focused FocusTextBox is highlighted; the one left and TextBox1 keep their colour.
+    ' Only the focused FocusTextBox is highlighted; the one left and TextBox1 keep their colour.
     <Fact>
     Public Sub FocusTextBoxHighlightsOnlyWhileFocused()
         Using form As New FocusTextBoxTest.frmFocusTextBoxTest()
@@ -33,7 +33,7 @@ Public Class FormTests
         Return form
     End Function
 
-    ' Jobs 4 and 5: 決定 OK disables 取消 and reaches frmTest01; Cancel does neither; 取消 only asks.
+    ' 決定 OK disables 取消 and reaches frmTest01; Cancel does neither; 取消 only asks.
     <Fact>
     Public Sub CommitAndCancelButtonsAskFirst()
         Dim form = ShowTest01()
@@ -53,7 +53,7 @@ Public Class FormTests
         Answering(Sub() form.Close(), DialogResult.OK, DialogResult.OK)
     End Sub
 
-    ' Job 6: closing asks; Cancel keeps the form open, OK closes it after frmTest01's Closing handler.
+    ' Closing asks; Cancel keeps the form open, OK closes it after frmTest01's Closing handler.
     <Fact>
     Public Sub ClosingAsksAndRaisesClosing()
         Dim form = ShowTest01()
@@ -67,7 +67,7 @@ Public Class FormTests
         Assert.True(form.IsDisposed)
     End Sub
 
-    ' Job 7: Message is the status bar's text.
+    ' Message is the status bar's text.
     <Fact>
     Public Sub MessageSetsStatusBarText()
         Dim form = ShowTest01()

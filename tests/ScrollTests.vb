@@ -1,6 +1,6 @@
 Public Class ScrollTests
 
-    ' Job 1: frmWinHscrTest as the program starts it; Start, a finished pass, Stop, and a handler's stop.
+    ' frmWinHscrTest as the program starts it; Start, a finished pass, Stop, and a handler's stop.
     <Fact>
     Public Sub WinHscrTestStartScrollsAndStopHolds()
         Using form As New WinHscrTest.frmWinHscrTest()
@@ -39,7 +39,7 @@ Public Class ScrollTests
         End Using
     End Sub
 
-    ' Job 2: HscrLabel on a form scrolls, re-enters at the form's right edge, stops, restarts,
+    ' HscrLabel on a form scrolls, re-enters at the form's right edge, stops, restarts,
     ' and stops when a handler asks.
     <Fact>
     Public Sub HscrLabelScrollsReentersStopsAndRestarts()
