@@ -12,17 +12,17 @@ namespace FormStandardTest
 		{
 			// Entry point: this test form is the application's main window, so closing it ends the
 			// message loop.
-			Application.Run(new FormStandardTest.frmTest01());
+			Application.Run(new frmTest01());
 		}
 
 		public frmTest01()
 		{
-			//This call is required by the Windows Form Designer.
 			Closing += frmTest01_Closing;
 			// Handlers are attached before InitializeComponent, so both are wired even if designer
 			// code later raises events. cmdCommitClick is an event of the base FormStandard form,
 			// letting this test form react to the shared commit button.
 			cmdCommitClick += frmTest01_cmdCommitClick;
+			//This call is required by the Windows Form Designer.
 			InitializeComponent();
 
 		}
@@ -35,7 +35,7 @@ namespace FormStandardTest
 		{
 			if (disposing)
 			{
-				if ((components != null))
+				if (components != null)
 				{
 					components.Dispose();
 				}
